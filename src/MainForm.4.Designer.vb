@@ -1,0 +1,4 @@
+Partial Class MainForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
