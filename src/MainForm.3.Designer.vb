@@ -1,4 +1,0 @@
-Partial Class MainForm
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
