@@ -249,7 +249,7 @@ Partial Public Class MainForm
         ' The image loads asynchronously, so the labels below are filled without waiting for the
         ' download.
         NCovImageBox.LoadAsync(tempData.desc.imgUrl)
-        NCovVirusLbl.Text = String.Format("病毒：{0}", tempData.desc.passWay)
+        NCovVirusLbl.Text = String.Format("病毒：{0}", tempData.desc.virus)
         NCovInfectSourceLbl.Text = String.Format("传染源：{0}", tempData.desc.infectSource)
         NCovPassWayLbl.Text = String.Format("传播途径：{0}", tempData.desc.passWay)
         NCovRemark1Lbl.Text = String.Format("{0}", tempData.desc.remark1)
