@@ -31,9 +31,9 @@ Namespace Moudle
             Dim NCovKey = KeyBuilder.ToString
             ' The last AppendLine leaves a trailing newline, which is cut here. "num=200" is
             ' always appended, so the string is never too short for this.
-            NCovKey = NCovKey.Substring(0, NCovKey.Length - vbNewLine.Length)
+            NCovKey = NCovKey.Substring(0, NCovKey.Length - Environment.NewLine.Length)
             ' Joins the lines into a query string, e.g. "key=…&num=200&type=1".
-            NCovKey = NCovKey.Replace(vbNewLine, "&")
+            NCovKey = NCovKey.Replace(Environment.NewLine, "&")
             Dim NCovJson = IM_Http.DoGet("http://api.tianapi.com", "txapi/ncovsame/index", NCovKey, 0)
             Console.WriteLine(NCovJson)
             Return IM_Json.LoadObject(Of MD_NCovSame)(NCovJson)
