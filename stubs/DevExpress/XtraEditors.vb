@@ -79,6 +79,27 @@ Namespace XtraEditors
                 Image = TryCast(value, Image)
             End Set
         End Property
+
+        ''' <summary>
+        ''' Downloads the picture at url on a pool thread, then shows it on the thread that asked for it; a
+        ''' load that fails leaves the picture as it was.
+        ''' </summary>
+        Public Shadows Sub LoadAsync(url As String)
+            Dim caller = Threading.SynchronizationContext.Current
+            Threading.Tasks.Task.Run(
+                Sub()
+                    Dim data As Byte()
+                    Try
+                        Using client As New Net.WebClient()
+                            data = client.DownloadData(url)
+                        End Using
+                    Catch ex As Net.WebException
+                        Return
+                    End Try
+                    Dim show As Threading.SendOrPostCallback = Sub(state) Image = Image.FromStream(New IO.MemoryStream(data))
+                    If caller Is Nothing Then show(Nothing) Else caller.Post(show, Nothing)
+                End Sub)
+        End Sub
     End Class
 
     ''' <summary>
