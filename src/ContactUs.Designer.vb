@@ -1,8 +1,6 @@
 Partial Class ContactUs
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private components As System.ComponentModel.IContainer
-
     Friend WithEvents AuthorLbl As DevExpress.XtraEditors.LabelControl
 
     Private Sub InitializeComponent()
