@@ -130,6 +130,7 @@ Partial Public Class MainForm
         NCovCityTree.Nodes.Clear()
 
         Dim confirmedCount = 0
+        Dim suspectedCount = 0
         Dim curedCount = 0
         Dim deadCount = 0
         Dim curedPercent = "0%"
@@ -148,6 +149,7 @@ Partial Public Class MainForm
             deadPercent = String.Format("{0}%", Math.Round(CInt(item.deadCount) / CInt(item.confirmedCount) * 100, 2))
             Dim parentNode = NCovCityTree.AppendNode(New Object() {item, item.provinceName, item.confirmedCount, item.curedCount, curedPercent, item.deadCount, deadPercent}, nodeall)
             confirmedCount += CInt(item.confirmedCount)
+            suspectedCount += CInt(item.suspectedCount)
             curedCount += CInt(item.curedCount)
             deadCount += CInt(item.deadCount)
             If item.cities.Count > 0 Then
@@ -168,7 +170,7 @@ Partial Public Class MainForm
         deadPercent = String.Format("{0}%", Math.Round(deadCount / confirmedCount * 100, 2))
         ' Column 0 gets a fresh NCovCity built from the summed totals, so the root row carries the
         ' same object type as the province and city rows.
-        nodeall.SetValue(0, New NCovCity("全国", confirmedCount.ToString(), curedCount.ToString(), curedCount.ToString(), deadCount.ToString()))
+        nodeall.SetValue(0, New NCovCity("全国", confirmedCount.ToString(), suspectedCount.ToString(), curedCount.ToString(), deadCount.ToString()))
         nodeall.SetValue(1, "全国")
         ' Indexes 0 to 6 follow the AppendNode array order: object, name, confirmed, cured, cured
         ' %, dead, dead %.
@@ -282,7 +284,7 @@ Partial Public Class MainForm
         ' the same second use the same path.
         Dim file = String.Format("{0}\Export\全国疫情数据_{1}.xlsx", IM_AppPath.GetPath(), DateTime.Now.ToString("yyyyMMddHHmmss"))
         NCovCityTree.ExportToXlsx(file)
-        IM_Log.Showlog(String.Format("导出成功！{0}{1}", IM_AppPath.NewLine(1), file), MsgType.Error)
+        IM_Log.Showlog(String.Format("导出成功！{0}{1}", IM_AppPath.NewLine(1), file), MsgType.Information)
     End Sub
 
     Private Sub DoScanNCovSameBtn_Click(sender As Object, e As EventArgs) Handles DoScanNCovSameBtn.Click
