@@ -21,11 +21,11 @@ Namespace Moudle
             End If
 
             If sameNo <> String.Empty Then
-                KeyBuilder.AppendLine(String.Format("no={0}", sameNo))
+                KeyBuilder.AppendLine(String.Format("no={0}", Uri.EscapeDataString(sameNo)))
             End If
 
             If sameArrive <> String.Empty Then
-                KeyBuilder.AppendLine(String.Format("arrive={0}", sameArrive))
+                KeyBuilder.AppendLine(String.Format("arrive={0}", Uri.EscapeDataString(sameArrive)))
             End If
 
             Dim NCovKey = KeyBuilder.ToString

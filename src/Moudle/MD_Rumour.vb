@@ -24,7 +24,7 @@ Public Class MD_Rumour
         ' request without a word filter.
         If Not word = String.Empty Then
             ' Both requests always ask for page 1 with 30 items per page.
-            Json = IM_Http.DoGet("http://api.tianapi.com", "txapi/rumour/index", String.Format("key=YOUR_TIANAPI_KEY&word={0}&num=30&page=1", word), 0)
+            Json = IM_Http.DoGet("http://api.tianapi.com", "txapi/rumour/index", String.Format("key=YOUR_TIANAPI_KEY&word={0}&num=30&page=1", Uri.EscapeDataString(word)), 0)
         Else
             Json = IM_Http.DoGet("http://api.tianapi.com", "txapi/rumour/index", "key=YOUR_TIANAPI_KEY&num=30&page=1", 0)
 
