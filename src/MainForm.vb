@@ -64,7 +64,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        AnimateWindow(Me.Handle, 1500, 65552)
+        AnimateWindow(Me.Handle, 1500, AwHide Or AwCenter)
     End Sub
 
     Private Sub ContactUsBtn_Click(sender As Object, e As EventArgs) Handles ContactUsBtn.Click
@@ -73,7 +73,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        AnimateWindow(Me.Handle, 1500, 655360)
+        AnimateWindow(Me.Handle, 1500, AwBlend Or AwActivate)
     End Sub
 
     Public Sub ShowTime()
@@ -100,7 +100,7 @@ Partial Public Class MainForm
     Private Sub Box_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles NCovSameNoBox.ButtonClick, NCovSameArriveBox.ButtonClick
         Select Case e.Button.Kind
             ' Only this button kind clears the box; other buttons do nothing.
-            Case CType(2, ButtonPredefines)
+            Case ButtonPredefines.Ellipsis
                 ' Both Text and EditValue are cleared, so the next search sends an empty string
                 ' for this field.
                 CType(sender, ButtonEdit).Text = String.Empty

@@ -20,15 +20,15 @@ Friend NotInheritable Class Program
         UserLookAndFeel.Default.SetSkinStyle("DevExpress Style")
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
-        Dim bl As Boolean
-        Dim mutname As String
+        Dim createdNew As Boolean
+        Dim mutexName As String
         ' The mutex name comes from the entry assembly's full name, so only copies of the same
         ' assembly identity block each other.
-        mutname = System.Reflection.Assembly.GetEntryAssembly().FullName
+        mutexName = System.Reflection.Assembly.GetEntryAssembly().FullName
         '要检测的互斥体名称
-        Using mut As New Mutex(False, mutname, bl)
-            ' bl is True only when this process created the mutex; a running copy already owns it.
-            If bl = True Then
+        Using mut As New Mutex(False, mutexName, createdNew)
+            ' createdNew is True only when this process created the mutex; a running copy already owns it.
+            If createdNew Then
                 ' Run blocks until the main form closes, and Using keeps the mutex held until
                 ' then.
                 Application.Run(New MainForm)
