@@ -58,8 +58,6 @@ Partial Public Class MainForm
         Dim xtraRst = XtraMessageBox.Show("是否退出系统？", "退出？", MessageBoxButtons.YesNo, MessageBoxIcon.Question, DevExpress.Utils.DefaultBoolean.True)
         If xtraRst = Windows.Forms.DialogResult.Yes Then
             Application.Exit()
-        Else
-
         End If
     End Sub
 
@@ -159,7 +157,7 @@ Partial Public Class MainForm
                     ' Each city is wrapped in an NCovCity so column 0 holds one type at every
                     ' level. The city name goes into the slot shown as provinceName.
                     Dim tempNCovCity As New NCovCity(String.Format("{0}", city.cityName), city.confirmedCount, city.suspectedCount, city.curedCount, city.deadCount)
-                    Dim childNode = NCovCityTree.AppendNode(New Object() {tempNCovCity, tempNCovCity.provinceName, tempNCovCity.confirmedCount, tempNCovCity.curedCount, curedPercent, tempNCovCity.deadCount, deadPercent}, parentNode)
+                    NCovCityTree.AppendNode(New Object() {tempNCovCity, tempNCovCity.provinceName, tempNCovCity.confirmedCount, tempNCovCity.curedCount, curedPercent, tempNCovCity.deadCount, deadPercent}, parentNode)
                 Next
             End If
         Next
@@ -204,7 +202,7 @@ Partial Public Class MainForm
         Dim parentNode As TreeListNode = Nothing
         For Each item As NCovSame In data.newslist
             ' objType(item.type) throws KeyNotFoundException for a type code outside "1" to "8".
-            Dim childNode = NCovSameTree.AppendNode(New Object() {item, item.date, objType(item.type), String.Format("{0} {1}", item.no, item.no_sub), item.pos_start, item.pos_end, item.who}, parentNode)
+            NCovSameTree.AppendNode(New Object() {item, item.date, objType(item.type), String.Format("{0} {1}", item.no, item.no_sub), item.pos_start, item.pos_end, item.who}, parentNode)
         Next
         NCovSameTree.EndUnboundLoad()
         NCovSameTree.ExpandToLevel(0)
@@ -226,7 +224,7 @@ Partial Public Class MainForm
         NCovRumourTree.Nodes.Clear()
         Dim parentNode As TreeListNode = Nothing
         For Each item As Rumour In data.newslist
-            Dim childNode = NCovRumourTree.AppendNode(New Object() {item, item.date, item.explain, item.title, item.desc, item.author}, parentNode)
+            NCovRumourTree.AppendNode(New Object() {item, item.date, item.explain, item.title, item.desc, item.author}, parentNode)
         Next
         NCovRumourTree.EndUnboundLoad()
         NCovRumourTree.ExpandToLevel(0)
@@ -268,7 +266,7 @@ Partial Public Class MainForm
         NCovNewsTree.Nodes.Clear()
         Dim parentNode As TreeListNode = Nothing
         For Each item As News In tempData.news
-            Dim childNode = NCovNewsTree.AppendNode(New Object() {item, item.pubDateStr, item.title, item.summary, item.infoSource, item.provinceName}, parentNode)
+            NCovNewsTree.AppendNode(New Object() {item, item.pubDateStr, item.title, item.summary, item.infoSource, item.provinceName}, parentNode)
         Next
         NCovNewsTree.EndUnboundLoad()
         NCovNewsTree.ExpandToLevel(0)
