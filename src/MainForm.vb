@@ -66,8 +66,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ContactUsBtn_Click(sender As Object, e As EventArgs) Handles ContactUsBtn.Click
-        Dim sayhioObj As New ContactUs
-        sayhioObj.ShowDialog()
+        Dim contactUsForm As New ContactUs
+        contactUsForm.ShowDialog()
     End Sub
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -87,7 +87,7 @@ Partial Public Class MainForm
         ShowTime()
     End Sub
 
-    Private Sub DataTree_AfterCheckNode(sender As Object, e As NodeEventArgs) Handles NCovCityTree.AfterCheckNode
+    Private Sub NCovCityTree_AfterCheckNode(sender As Object, e As NodeEventArgs) Handles NCovCityTree.AfterCheckNode
         Dim node As TreeListNode = e.Node
         ' Only direct children are set here.
         For Each child As TreeListNode In node.Nodes
