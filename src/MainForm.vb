@@ -301,12 +301,12 @@ Partial Public Class MainForm
         Dim foundNode As TreeListNode = NCovNewsTree.FocusedNode
         If foundNode Is Nothing Then Return
         ' Column 0 holds the News object added in LoadNCov.
-        Dim newInfo As News = foundNode.GetValue(0)
-        If newInfo Is Nothing Then Return
+        Dim newsItem As News = foundNode.GetValue(0)
+        If newsItem Is Nothing Then Return
         Dim newsUri As Uri = Nothing
         ' Only absolute http or https URLs reach Process.Start; any other scheme or relative text
         ' is ignored.
-        If Uri.TryCreate(newInfo.sourceUrl, UriKind.Absolute, newsUri) AndAlso (newsUri.Scheme = Uri.UriSchemeHttp OrElse newsUri.Scheme = Uri.UriSchemeHttps) Then
+        If Uri.TryCreate(newsItem.sourceUrl, UriKind.Absolute, newsUri) AndAlso (newsUri.Scheme = Uri.UriSchemeHttp OrElse newsUri.Scheme = Uri.UriSchemeHttps) Then
             Process.Start(newsUri.AbsoluteUri)
         End If
     End Sub
